@@ -41,6 +41,10 @@ Public Class Calendar
     Private objDowLabels As New Microsoft.VisualBasic.Collection
     Private objDayLabels As New Microsoft.VisualBasic.Collection
     Private objImgLabels As New Microsoft.VisualBasic.Collection
+    ''' <summary>
+    ''' Shows each picture's sToolTipText while the pointer hovers over it.
+    ''' </summary>
+    Private objToolTip As New System.Windows.Forms.ToolTip
 
     Public Event ImageClicked(ByVal dtmDateClicked As Date, ByVal sImageTag As String)
     Public Event DateClicked(ByVal dtmDateClicked As Date)
@@ -347,6 +351,9 @@ Public Class Calendar
                 .Top = lngTop
                 .Cursor = Cursors.Hand
                 .Text = sToolTipText
+                objToolTip.SetToolTip(pic, sToolTipText)
+                ' The four positions step 30 across and 25 down, so four pictures fit on one day.
+                .Size = New System.Drawing.Size(30, 25)
                 .SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
                 .Visible = True
             End With
