@@ -32,6 +32,13 @@ Public Class ExampleForm
   End Sub
 
   Private Sub objCalendar_Load(ByVal sender As Object, ByVal e As EventArgs) Handles objCalendar.Load
+    ShowTodaysPicture()
+  End Sub
+
+  ''' <summary>
+  ''' Places today's picture. DisplayImageForDate places nothing when today is not in the shown month.
+  ''' </summary>
+  Private Sub ShowTodaysPicture()
     objCalendar.DisplayImageForDate(Today, IO.Path.Combine(Application.StartupPath, "today.png"), "today", CylaTix.Calendar.enuImgPosition.Four, "Today's picture")
   End Sub
 
@@ -49,6 +56,8 @@ Public Class ExampleForm
 
   Private Sub objCalendar_SelectedMonthChanged(ByVal dtmSelectedDate As Date) Handles objCalendar.SelectedMonthChanged
     Console.WriteLine("SelectedMonthChanged " & Format(dtmSelectedDate, "yyyy-MM-dd"))
+    objCalendar.ClearAllImages()
+    ShowTodaysPicture()
   End Sub
 
   Private Sub objCalendar_ImageClicked(ByVal dtmDateClicked As Date, ByVal sImageTag As String) Handles objCalendar.ImageClicked
