@@ -390,14 +390,16 @@ Public Class Calendar
                 objImgLabels.Remove(1)
             Next
 
-            ' The sweep over Me.Controls runs six times. Each pass removes every control it
-            ' reaches whose name starts with "img", which covers the boxes created by
-            ' DisplayImageForDate.
+            ' The sweep over Me.Controls runs six times. Each pass walks a copy of the collection
+            ' and removes and disposes, with its picture, every control whose name starts with
+            ' "img", which covers the boxes created by DisplayImageForDate.
             For j = 1 To 6
 
-                For Each ctl In Me.Controls
+                For Each ctl In New ArrayList(Me.Controls)
                     If Not ctl Is Nothing AndAlso Strings.Left(CStr(ctl.Name.ToString), 3) = "img" Then
                         Me.Controls.Remove(ctl)
+                        CType(ctl, PictureBox).Image.Dispose()
+                        ctl.Dispose()
                         ctl = Nothing
                     End If
                 Next

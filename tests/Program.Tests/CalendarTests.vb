@@ -136,6 +136,15 @@ Public Class CalendarTests
     objCalendar.ClearAllImages()
     Assert.Empty(Pictures())
     Assert.False(objCalendar.AnyImagesVisible)
+
+    ' Four pictures on every day of the month are all gone after one call.
+    For intDay As Integer = 1 To Date.DaysInMonth(Today.Year, Today.Month)
+      For Each ePosition As Calendar.enuImgPosition In [Enum].GetValues(GetType(Calendar.enuImgPosition))
+        objCalendar.DisplayImageForDate(DateSerial(Today.Year, Today.Month, intDay), sImage, "", ePosition)
+      Next
+    Next
+    objCalendar.ClearAllImages()
+    Assert.Empty(Pictures())
   End Sub
 
   <Fact>
