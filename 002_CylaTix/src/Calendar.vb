@@ -131,19 +131,19 @@ Public Class Calendar
             ' these designer names.
             For Each ctl In Me.Controls
                 If Strings.Left(ctl.Name, 6) = "lblDow" Then
-                    Me.objDowLabels.Add(ctl, CStr(ctl.Name), Nothing, Nothing)
+                    Me.objDowLabels.Add(ctl, ctl.Name)
                 End If
             Next
 
             For Each ctl In Me.Controls
                 If Strings.Left(ctl.Name, 6) = "lblDay" Then
-                    Me.objDayLabels.Add(ctl, CStr(ctl.Name), Nothing, Nothing)
+                    Me.objDayLabels.Add(ctl, ctl.Name)
                 End If
             Next
 
             For Each ctl In Me.Controls
                 If Strings.Left(ctl.Name, 3) = "img" Then
-                    Me.objImgLabels.Add(ctl, CStr(ctl.Name), Nothing, Nothing)
+                    Me.objImgLabels.Add(ctl, ctl.Name)
                 End If
             Next
 
@@ -363,7 +363,7 @@ Public Class Calendar
             ' The handler is attached by hand because these boxes are created at run time and are
             ' not WithEvents fields.
             AddHandler pic.Click, AddressOf img_Click
-            Me.objImgLabels.Add(pic, pic.Name, Nothing, Nothing)
+            Me.objImgLabels.Add(pic, pic.Name)
 
             Return True
         Catch ex As Exception
@@ -396,7 +396,7 @@ Public Class Calendar
             For j = 1 To 6
 
                 For Each ctl In New ArrayList(Me.Controls)
-                    If Not ctl Is Nothing AndAlso Strings.Left(CStr(ctl.Name.ToString), 3) = "img" Then
+                    If Not ctl Is Nothing AndAlso Strings.Left(ctl.Name, 3) = "img" Then
                         Me.Controls.Remove(ctl)
                         CType(ctl, PictureBox).Image.Dispose()
                         ctl.Dispose()
