@@ -164,8 +164,8 @@ Public Class CyreNo
         ElseIf Value = PanelStyle.ClipboardAndArrowKeysStyle Then
           Me.grpInk.Left = 0
           Me.grpInk.Width = Me.Width - 150
-          Me.grpArrows.Left = Me.grpInk.Left + Me.grpInk.Width + ThinInkWidth
-          Me.grpCellValue.Left = Me.grpInk.Left + Me.grpInk.Width + ThinInkWidth
+          Me.grpArrows.Left = Me.grpInk.Left + Me.grpInk.Width + 10
+          Me.grpCellValue.Left = Me.grpInk.Left + Me.grpInk.Width + 10
         Else
           Me.grpInk.Left = 219
           Me.grpInk.Width = Me.Width - 363
